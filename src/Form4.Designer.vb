@@ -285,7 +285,7 @@ Partial Class Form4
         Me.MainMenu2.MenuItems.Add(Me.MenuSeries)
         Me.MainMenu2.MenuItems.Add(Me.MenuParallel)
         Me.MainMenu2.MenuItems.Add(Me.MenuReset)
-        Me.MainMenu2.MenuItems.Add(Me.MenuHelp)
+        Me.mainMenu1.MenuItems.Add(Me.MenuHelp)
         '
         'MenuSeries
         '

@@ -70,4 +70,16 @@ Public Class ResCalcTests
                 Assert.True(Forms.Form3.Visible)
             End Sub)
     End Sub
+
+    <Fact>
+    Sub HelpMenuShowsHowToUseAboutAndExits()
+        Run(Sub()
+                Dim calc = Shown()
+                Assert.Same(calc.MenuHelp, calc.Menu.MenuItems(3))
+                Assert.Equal("Email support@mail.example for help.", Message(AddressOf calc.MenuIns.PerformClick))
+                Assert.StartsWith("Program: ResCalc", Message(AddressOf calc.MenuAbout.PerformClick))
+                calc.MenuExit.PerformClick()
+                Assert.True(calc.IsDisposed)
+            End Sub)
+    End Sub
 End Class
