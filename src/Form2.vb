@@ -82,7 +82,7 @@ Public Class Form2
         Else
             ' The prefix text must match a designer item exactly. Any other text falls through to
             ' the last factor, here kV. For example, "2.5" with kV gives 2500.
-            Voltage = Val(InVolts.Text * IIf(PreVolt.Text = "mV", 0.001, IIf(PreVolt.Text = "V", 1, 1000)))
+            Voltage = Val(InVolts.Text) * IIf(PreVolt.Text = "mV", 0.001, IIf(PreVolt.Text = "V", 1, 1000))
         End If
         ' Nothing for a Double is 0, so this keeps an entered zero equal to an empty box.
         ' ValueCalc then treats that quantity as not given.
@@ -94,7 +94,7 @@ Public Class Form2
             Resistance = 0
         Else
             ' For example, "4.7" with kΩ gives 4700 ohms.
-            Resistance = Val(InOhms.Text * IIf(PreOhm.Text = "Ω", 1, IIf(PreOhm.Text = "kΩ", 1000, 1000000)))
+            Resistance = Val(InOhms.Text) * IIf(PreOhm.Text = "Ω", 1, IIf(PreOhm.Text = "kΩ", 1000, 1000000))
         End If
         If Resistance = 0 Then Resistance = Nothing
         Math.Round(Resistance, 4)
@@ -103,7 +103,7 @@ Public Class Form2
         If InAmps.Text = Nothing Then
             Amperage = 0
         Else
-            Amperage = Val(InAmps.Text * IIf(PreAmp.Text = "µA", 1 / 1000000, IIf(PreAmp.Text = "mA", 1 / 1000, 1)))
+            Amperage = Val(InAmps.Text) * IIf(PreAmp.Text = "µA", 1 / 1000000, IIf(PreAmp.Text = "mA", 1 / 1000, 1))
         End If
         If Amperage = 0 Then Amperage = Nothing
         Math.Round(Amperage, 4)
@@ -113,7 +113,7 @@ Public Class Form2
             Wattage = 0
         Else
             ' For example, "250" with mW gives 0.25 W.
-            Wattage = Val(InWatts.Text * IIf(PreWatt.Text = "µW", 1 / 1000000, IIf(PreWatt.Text = "mW", 1 / 1000, IIf(PreWatt.Text = "W", 1, IIf(PreWatt.Text = "kW", 1000, 1000000)))))
+            Wattage = Val(InWatts.Text) * IIf(PreWatt.Text = "µW", 1 / 1000000, IIf(PreWatt.Text = "mW", 1 / 1000, IIf(PreWatt.Text = "W", 1, IIf(PreWatt.Text = "kW", 1000, 1000000))))
         End If
         If Wattage = 0 Then Wattage = Nothing
         Math.Round(Wattage, 4)

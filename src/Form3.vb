@@ -406,8 +406,12 @@ Public Class Form3
         Else
             e.Graphics.FillRectangle(Peachpuff, 15, 77, 40, 7)
         End If
-        e.Graphics.Dispose()
+        g.Dispose()
         p2.Dispose()
+        p3.Dispose()
+        For Each Fill As SolidBrush In New SolidBrush() {Black, Blue, Brown, Gray, Green, Orange, Peachpuff, Red, Violet, White, Yellow, Silver, Gold}
+            Fill.Dispose()
+        Next
     End Sub
 #End Region
 

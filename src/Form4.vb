@@ -72,25 +72,15 @@ Public Class Form4
 
         Else
 
-            ' The empty box is written back as 0, so the user sees the zero after the calculation.
-            If Input1.Text = Nothing Then
-                Input1.Text = 0
-            End If
-            If Input2.Text = Nothing Then
-                Input2.Text = 0
-            End If
-            If Input3.Text = Nothing Then
-                Input3.Text = 0
-            End If
 
             ' Unit text must match "Ω" or "kΩ" exactly; any other text, including an empty one, is
             ' scaled as MΩ.
-            i = Val(Input1.Text * IIf(Prefix1.Text = "Ω", 1, _
-            IIf(Prefix1.Text = "kΩ", 1000, 1000000)))
-            j = Val(Input2.Text * IIf(Prefix2.Text = "Ω", 1, _
-            IIf(Prefix2.Text = "kΩ", 1000, 1000000)))
-            k = Val(Input3.Text * IIf(Prefix3.Text = "Ω", 1, _
-            IIf(Prefix3.Text = "kΩ", 1000, 1000000)))
+            i = Val(Input1.Text) * IIf(Prefix1.Text = "Ω", 1, _
+            IIf(Prefix1.Text = "kΩ", 1000, 1000000))
+            j = Val(Input2.Text) * IIf(Prefix2.Text = "Ω", 1, _
+            IIf(Prefix2.Text = "kΩ", 1000, 1000000))
+            k = Val(Input3.Text) * IIf(Prefix3.Text = "Ω", 1, _
+            IIf(Prefix3.Text = "kΩ", 1000, 1000000))
 
 
             ' Values are rounded to three decimals in ohms before UnitFunction picks the display
@@ -129,9 +119,9 @@ Public Class Form4
             unit = "No Text"
 
 
-        ElseIf Input1.Text = "0" Or _
-        Input2.Text = "0" Or _
-        Input3.Text = "0" Then
+        ElseIf (Val(Input1.Text) = 0 And Input1.Text <> Nothing) Or _
+        (Val(Input2.Text) = 0 And Input2.Text <> Nothing) Or _
+        (Val(Input3.Text) = 0 And Input3.Text <> Nothing) Then
 
             unit = "Short"
 
@@ -143,22 +133,13 @@ Public Class Form4
 
 
         Else
-            If Input1.Text = Nothing Then
-                Input1.Text = 0
-            End If
-            If Input2.Text = Nothing Then
-                Input2.Text = 0
-            End If
-            If Input3.Text = Nothing Then
-                Input3.Text = 0
-            End If
 
-            i = Val(Input1.Text * IIf(Prefix1.Text = "Ω", 1, _
-            IIf(Prefix1.Text = "kΩ", 1000, 1000000)))
-            j = Val(Input2.Text * IIf(Prefix2.Text = "Ω", 1, _
-            IIf(Prefix2.Text = "kΩ", 1000, 1000000)))
-            k = Val(Input3.Text * IIf(Prefix3.Text = "Ω", 1, _
-            IIf(Prefix3.Text = "kΩ", 1000, 1000000)))
+            i = Val(Input1.Text) * IIf(Prefix1.Text = "Ω", 1, _
+            IIf(Prefix1.Text = "kΩ", 1000, 1000000))
+            j = Val(Input2.Text) * IIf(Prefix2.Text = "Ω", 1, _
+            IIf(Prefix2.Text = "kΩ", 1000, 1000000))
+            k = Val(Input3.Text) * IIf(Prefix3.Text = "Ω", 1, _
+            IIf(Prefix3.Text = "kΩ", 1000, 1000000))
 
             ' Both arguments of IIf are always evaluated, so 1 / 0 is still computed for an empty
             ' box; as Double division it gives Infinity rather than an error, and the zero branch

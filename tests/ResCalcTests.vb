@@ -46,6 +46,20 @@ Public Class ResCalcTests
     End Sub
 
     <Fact>
+    Sub ParallelAfterSeriesUsesTheEnteredValues()
+        Run(Sub()
+                Dim calc = Shown()
+                calc.Input1.Text = "100"
+                calc.Input2.Text = "100"
+                calc.SeriesCalc.PerformClick()
+                Assert.Equal("200 Ω", calc.Output.Text)
+                calc.Parallel.PerformClick()
+                Assert.Equal("50 Ω", calc.Output.Text)
+                Assert.Equal("", calc.Input3.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub ResetClearsTheBoxesAndUnits()
         Run(Sub()
                 Dim calc = Shown()

@@ -65,6 +65,18 @@ Public Class ResColorTests
     End Sub
 
     <Fact>
+    Sub PaintLeavesTheGivenGraphicsUsable()
+        Run(Sub()
+                Dim color = Shown()
+                Using picture As New Drawing.Bitmap(color.Width, color.Height), g = Drawing.Graphics.FromImage(picture)
+                    Dim paint = GetType(ResPhone.Form3).GetMethod("OnPaint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    paint.Invoke(color, {New PaintEventArgs(g, color.ClientRectangle)})
+                    g.FillRectangle(Drawing.Brushes.Black, 0, 0, 1, 1)
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub MenuOpensTheOtherScreens()
         Run(Sub()
                 Dim color = Shown()

@@ -59,6 +59,7 @@ Public Class ResLawTests
     <Theory>
     <InlineData("12", "", "")>
     <InlineData("12", "4.7", "3")>
+    <InlineData(".", "4.7", "")>
     Sub AsksForTwoKnownsAndResets(ByVal volts As String, ByVal ohms As String, ByVal amps As String)
         Run(Sub()
                 Dim law = Shown()
