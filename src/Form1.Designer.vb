@@ -25,7 +25,7 @@ Partial Class Form1
         Me.ResCalc = New System.Windows.Forms.Button()
         Me.ResColor = New System.Windows.Forms.Button()
         Me.ResLaw = New System.Windows.Forms.Button()
-        Me.Leave = New System.Windows.Forms.Button()
+        Me.ExitButton = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -65,16 +65,16 @@ Partial Class Form1
         Me.ResLaw.TabIndex = 1
         Me.ResLaw.Text = "ResLaw"
         '
-        'Leave
+        'ExitButton
         '
-        Me.Leave.BackColor = System.Drawing.Color.Black
-        Me.Leave.Font = New System.Drawing.Font("Tahoma", 16.0!, System.Drawing.FontStyle.Bold)
-        Me.Leave.ForeColor = System.Drawing.Color.DarkGray
-        Me.Leave.Location = New System.Drawing.Point(127, 132)
-        Me.Leave.Name = "Leave"
-        Me.Leave.Size = New System.Drawing.Size(110, 35)
-        Me.Leave.TabIndex = 4
-        Me.Leave.Text = "EXIT"
+        Me.ExitButton.BackColor = System.Drawing.Color.Black
+        Me.ExitButton.Font = New System.Drawing.Font("Tahoma", 16.0!, System.Drawing.FontStyle.Bold)
+        Me.ExitButton.ForeColor = System.Drawing.Color.DarkGray
+        Me.ExitButton.Location = New System.Drawing.Point(127, 132)
+        Me.ExitButton.Name = "ExitButton"
+        Me.ExitButton.Size = New System.Drawing.Size(110, 35)
+        Me.ExitButton.TabIndex = 4
+        Me.ExitButton.Text = "EXIT"
         '
         'Label1
         '
@@ -124,7 +124,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Leave)
+        Me.Controls.Add(Me.ExitButton)
         Me.Controls.Add(Me.ResCalc)
         Me.ForeColor = System.Drawing.Color.White
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -138,7 +138,7 @@ Partial Class Form1
     Friend WithEvents ResCalc As System.Windows.Forms.Button
     Friend WithEvents ResColor As System.Windows.Forms.Button
     Friend WithEvents ResLaw As System.Windows.Forms.Button
-    Friend WithEvents Leave As System.Windows.Forms.Button
+    Friend WithEvents ExitButton As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -17,7 +17,7 @@ Public Class Form1
         Form3.Show()
     End Sub
 
-    Private Sub Leave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Leave.Click
+    Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         ' Closing this form ends Application.Run in Main, which exits the whole program.
         Me.Close()
     End Sub

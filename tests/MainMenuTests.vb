@@ -22,7 +22,7 @@ Public Class MainMenuTests
                 Dim menu As ResPhone.Form1 = Forms.Form1
                 menu.Show()
                 Assert.StartsWith("Created by:", Message(AddressOf menu.About.PerformClick))
-                menu.Leave.PerformClick()
+                menu.ExitButton.PerformClick()
                 Assert.True(menu.IsDisposed)
             End Sub)
     End Sub
