@@ -1,7 +1,7 @@
 Public Class Form2
     Dim Number, sunit, unit As String
     Dim Voltage, Resistance, Amperage, Wattage As Double
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Keypad handlers use ActiveBox, so it must name an input box before the first press.
         ActiveBox = InVolts
         Reset()

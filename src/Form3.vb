@@ -50,7 +50,7 @@ Public Class Form3
     ''' <summary>
     ''' Runs on this form's own Load event, so the first screen matches what Reset shows.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Start()
     End Sub
 

@@ -11,7 +11,7 @@ Public Class Form4
     Dim Click3 As Integer
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each unit is set to its first item, Ω, so a new session never starts with an empty unit,
         ' which would be read as MΩ.
         ResetForm()
@@ -196,7 +196,7 @@ Public Class Form4
         + "Made by: Jordan Fielding")
     End Sub
 
-    Private Sub MenuHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuIns.Click
+    Private Sub MenuIns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuIns.Click
         MessageBox.Show("Email support@mail.example for help.")
 
     End Sub
