@@ -38,7 +38,6 @@ Public Class Form2
         OutWatts.Hide()
         InVolts.Focus()
     End Sub
-    Dim Cursor As Integer
     Dim ActiveBox As TextBox = InVolts
     ''' <summary>
     ''' Both keypads share this handler. Each button's Tag holds the character it adds.
@@ -47,8 +46,7 @@ Public Class Form2
         Dim b As Button = CType(sender, Button)
         Number = b.Tag
         ' Digits are always appended at the end of the text, whatever the caret position.
-        Cursor = ActiveBox.TextLength
-        ActiveBox.Text = ActiveBox.Text.Insert(Cursor, Number)
+        ActiveBox.Text = ActiveBox.Text.Insert(ActiveBox.TextLength, Number)
     End Sub
     Private Sub Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Back.Click, back2.Click
         ' A TextLength equal to Nothing means zero. An empty box is left unchanged, so Remove is

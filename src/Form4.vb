@@ -6,9 +6,6 @@ Public Class Form4
     Dim sunit As String
     Dim unit As String
     Dim Number As String
-    Dim Click1 As Integer
-    Dim Click2 As Integer
-    Dim Click3 As Integer
 
 
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -51,7 +48,7 @@ Public Class Form4
 
     Private Sub SCalc()
         SerFunction()
-        Output.Text = unit.ToString()
+        Output.Text = unit
 
     End Sub
 
@@ -109,7 +106,7 @@ Public Class Form4
 
     Private Sub PCalc()
         ParFunction()
-        Output.Text = unit.ToString()
+        Output.Text = unit
     End Sub
 
     Private Sub ParFunction()
