@@ -188,7 +188,7 @@ Public Class Form3
 
     Private Sub Calculate()
         'concat ones and tens digits with thondsands onlt if fiveband checked
-        Preout = B1Val & B2Val & IIf(FiveBand.Checked, B3Val, "" & Chr(0))
+        Preout = B1Val & B2Val & IIf(FiveBand.Checked, B3Val, vbNullChar)
         res = (Convert.ToDouble(Preout) * B4Val)
         'Preout is "till" the highest digit for base multiplition
         'B4Val is the multiplier "untill" the highest digit by

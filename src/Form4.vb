@@ -188,8 +188,8 @@ Public Class Form4
 #Region " &Help & "
 
     Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
-        MessageBox.Show("Program: ResCalc" + Chr(13) + Chr(10) _
-        + "Version: 1" + Chr(13) + Chr(10) + "Year: 2008" + Chr(13) + Chr(10) _
+        MessageBox.Show("Program: ResCalc" + vbCrLf _
+        + "Version: 1" + vbCrLf + "Year: 2008" + vbCrLf _
         + "Made by: Jordan Fielding")
     End Sub
 
