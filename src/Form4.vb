@@ -102,7 +102,6 @@ Public Class Form4
 
 
 #Region " Parallel "
-#Region " Parallel "
 
     Private Sub PCalc()
         ParFunction()
@@ -157,7 +156,6 @@ Public Class Form4
     Private Sub ParCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Parallel.Click
         PCalc()
     End Sub
-#End Region
 #End Region
 
 #Region " Reset "
